@@ -59,7 +59,7 @@ Public Class Session
                 busy = True
                 ' The step runs from the window's own loop, so that the timer goes on closing
                 ' the boxes that it opens.
-                Dim stepNow As Action(Of Form1) = If(pending.Count > 0, pending.Dequeue(), Sub(f) Shown(f.Button24).PerformClick())
+                Dim stepNow As Action(Of Form1) = If(pending.Count > 0, pending.Dequeue(), Sub(f) Press(f.Button24))
                 Form.BeginInvoke(Sub()
                                      Try
                                          stepNow(Form)
@@ -75,15 +75,11 @@ Public Class Session
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Opens the tab that holds the control, as a user does before using it.</summary>
-    Public Shared Function Shown(Of T As Control)(control As T) As T
-        CType(control.Parent.Parent, TabControl).SelectedTab = CType(control.Parent, TabPage)
-        Return control
-    End Function
-
+    ''' <summary>Presses each button after opening the tab that holds it, as a user does.</summary>
     Public Shared Sub Press(ParamArray buttons() As Button)
         For Each button In buttons
-            Shown(button).PerformClick()
+            CType(button.Parent.Parent, TabControl).SelectedTab = CType(button.Parent, TabPage)
+            button.PerformClick()
         Next
     End Sub
 
