@@ -4,8 +4,8 @@ Public Class Form1
     Public str As String
     ''' <summary>
     ''' file1 is declared without a type, so it is an Object. It is shared by the Sysinternals,
-    ''' Nirsoft and password lists. Each Run button prefixes its own folder to whatever name the
-    ''' most recent list selection stored here.
+    ''' Nirsoft and password lists. Each Run button first stores its own list's choice here again,
+    ''' then prefixes its own folder to it.
     ''' </summary>
     Private file1
     Private OperatingSystem As String
@@ -130,7 +130,7 @@ Public Class Form1
             ' On failure the launch message is replaced rather than extended. The audit entry
             ' written below then records the error text in place of a successful launch.
             logString = "ERROR launching program: " & vbNewLine & AppToLaunch & vbNewLine & ex.Message & vbNewLine
-            MsgBox(logString, vbCritical + vbQuestion + vbSystemModal)
+            MsgBox(logString, vbCritical + vbSystemModal)
         End Try
 
         ' Logging is attempted whenever AuditLog is non-empty. Any write failure is swallowed, so
@@ -317,6 +317,7 @@ Public Class Form1
         ' execution1 is set only by a ListBox1 selection. This check stops Run from launching
         ' anything before a Sysinternals tool has been picked.
         If execution1 = "Sysinternal" Then
+            ListBox1_SelectedIndexChanged_1(ListBox1, e)
             Launcher("\deftwin\IR\sysinternals\" & file1)
         End If
     End Sub
@@ -367,6 +368,7 @@ Public Class Form1
         ' execution3 is set only by a ListBox2 selection, so Run does nothing until a Nirsoft tool
         ' has been picked.
         If execution3 = "Nirsoft" Then
+            ListBox2_SelectedIndexChanged(ListBox2, e)
             Launcher("\deftwin\Nirsoft\" & file1)
         End If
     End Sub
@@ -502,6 +504,7 @@ Public Class Form1
         ' execution4 is set only by a ListBox3 selection, so Run does nothing until a password
         ' tool has been picked.
         If execution4 = "PasswordTool" Then
+            ListBox3_SelectedIndexChanged(ListBox3, e)
             Launcher("\deftwin\Nirsoft\PasswordTools\" & file1)
         End If
     End Sub

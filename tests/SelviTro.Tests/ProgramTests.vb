@@ -77,19 +77,19 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub Sysinternal_ChoiceShowsDescriptionAndRunStartsIt()
-        Run(True, Sub(f) ChooseEach(f.ListBox1, f.TextBox8, f.Button8))
+        Run(True, Sub(f) ChooseEach(f.ListBox1, f.TextBox8, f.Button8, f.ListBox2))
         AssertChoices("\deftwin\IR\sysinternals\")
     End Sub
 
     <Fact>
     Public Sub Nirsoft_ChoiceShowsDescriptionAndRunStartsIt()
-        Run(True, Sub(f) ChooseEach(f.ListBox2, f.TextBox9, f.Button9))
+        Run(True, Sub(f) ChooseEach(f.ListBox2, f.TextBox9, f.Button9, f.ListBox3))
         AssertChoices("\deftwin\Nirsoft\")
     End Sub
 
     <Fact>
     Public Sub PasswordTool_ChoiceShowsDescriptionAndRunStartsIt()
-        Run(True, Sub(f) ChooseEach(f.ListBox3, f.TextBox10, f.Button10))
+        Run(True, Sub(f) ChooseEach(f.ListBox3, f.TextBox10, f.Button10, f.ListBox1))
         AssertChoices("\deftwin\Nirsoft\PasswordTools\")
     End Sub
 
@@ -125,9 +125,10 @@ Public Class ProgramTests
 
     ''' <summary>
     ''' Presses Run before any choice, then chooses each item of the list in turn, noting the
-    ''' description that it shows, and presses Run.
+    ''' description that it shows, and presses Run; then chooses in the other list and presses Run
+    ''' again, which starts this list's last choice once more.
     ''' </summary>
-    Private Sub ChooseEach(list As ListBox, description As TextBox, run As Button)
+    Private Sub ChooseEach(list As ListBox, description As TextBox, run As Button, other As ListBox)
         Press(run)
         For Each item As String In list.Items
             description.Clear()
@@ -135,6 +136,9 @@ Public Class ProgramTests
             Choices.Add({item, description.Text})
             run.PerformClick()
         Next
+        other.SelectedIndex = 0
+        Choices.Add(Choices.Last())
+        run.PerformClick()
     End Sub
 
     ''' <summary>
