@@ -13,13 +13,14 @@ Public Class Form1
     Private OS_TrustedCmd As String
     Private AuditLog As String
     ''' <summary>
-    ''' execution1, execution3 and execution4 act as flags that are set once a list selection has
-    ''' been made. execution2 instead holds the name of the chosen analysis tool.
+    ''' executionSysinternal, executionNirsoft and executionPasswordTool act as flags that are set
+    ''' once a list selection has been made. executionAnalysis instead holds the name of the chosen
+    ''' analysis tool.
     ''' </summary>
-    Public execution1 As String
-    Public execution2 As String
-    Public execution3 As String
-    Public execution4 As String
+    Public executionSysinternal As String
+    Public executionAnalysis As String
+    Public executionNirsoft As String
+    Public executionPasswordTool As String
     ''' <summary>
     ''' The separator is 80 "=" characters plus a newline. It matches the 80-column width of the
     ''' report header box and ends every log entry.
@@ -269,9 +270,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' execution2 stays empty until a radio button in the analysis tab raises CheckedChanged.
-        ' Until then Run matches no case and does nothing.
-        Select Case execution2
+        ' executionAnalysis stays empty until a radio button in the analysis tab raises
+        ' CheckedChanged. Until then Run matches no case and does nothing.
+        Select Case executionAnalysis
             Case "W.F.A."
                 Launcher("\deftwin\WFA.exe")
             Case "UltraSearch"
@@ -290,33 +291,33 @@ Public Class Form1
         TextBox7.Text = "W.F.A." & vbNewLine & vbNewLine & "This application decodes and analyzes some special files used by Windows OS. In these files is interesting information for forensic analysis. " & vbNewLine & vbNewLine & "Every analysis results can be printed in user-friendly form."
         ' The stored name must match a Case label in Button7_Click exactly, or Run will launch
         ' nothing.
-        execution2 = "W.F.A."
+        executionAnalysis = "W.F.A."
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         TextBox7.Text = "UltraSearch" & vbNewLine & vbNewLine & "UltraSearch searches files and folders on local NTFS drives and provides the results within just a few seconds. UltraSearch does not use a background process to build an index, it achieves its speed by working directly on the Master File Table (MFT) of the NTFS partitions. You can enter a file name or a pattern like *.exe and will see the results already while typing. Additional information like file size and last change date will be shown for the listed files and the Explorer context menu is available inside UltraSearch. The freeware lets you exclude folders, files or file types by providing an exclude filter. The search results can also be printed or exported as text, RTF, HTML, CSV and Excel file.Use UltraSearch wherever you like with the portable ZIP version."
-        execution2 = "UltraSearch"
+        executionAnalysis = "UltraSearch"
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         TextBox7.Text = "Pre-Search" & vbNewLine & vbNewLine & "Search all images in physical drive"
-        execution2 = "Pre-Search"
+        executionAnalysis = "Pre-Search"
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         TextBox7.Text = "Xn-View" & vbNewLine & vbNewLine & "XnView Portable is an easy-to-use photo viewer, organizer and converter. It's packaged as a portable app, so you view and alter your photos on the go. It's freeware for personal and educational use."
-        execution2 = "Xn-View"
+        executionAnalysis = "Xn-View"
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
         TextBox7.Text = "X-AgentRansack" & vbNewLine & vbNewLine & "AgentRansack is a powerful tool for searching files and informations on your hard disk, easy and fast to use."
-        execution2 = "X-AgentRansack"
+        executionAnalysis = "X-AgentRansack"
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ' execution1 is set only by a ListBox1 selection. This check stops Run from launching
-        ' anything before a Sysinternals tool has been picked.
-        If execution1 = "Sysinternal" Then
+        ' executionSysinternal is set only by a ListBox1 selection. This check stops Run from
+        ' launching anything before a Sysinternals tool has been picked.
+        If executionSysinternal = "Sysinternal" Then
             ListBox1_SelectedIndexChanged_1(ListBox1, e)
             Launcher("\deftwin\IR\sysinternals\" & file1)
         End If
@@ -325,7 +326,7 @@ Public Class Form1
     Private Sub ListBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' The flag is set before the Select. A list text that matches no case still enables Run
         ' with whatever file1 already holds.
-        execution1 = "Sysinternal"
+        executionSysinternal = "Sysinternal"
 
         ' The Case labels must match the ListBox1 item strings from the designer character for
         ' character. The comparison is case-sensitive under the default binary compare.
@@ -365,16 +366,16 @@ Public Class Form1
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' execution3 is set only by a ListBox2 selection, so Run does nothing until a Nirsoft tool
-        ' has been picked.
-        If execution3 = "Nirsoft" Then
+        ' executionNirsoft is set only by a ListBox2 selection, so Run does nothing until a Nirsoft
+        ' tool has been picked.
+        If executionNirsoft = "Nirsoft" Then
             ListBox2_SelectedIndexChanged(ListBox2, e)
             Launcher("\deftwin\Nirsoft\" & file1)
         End If
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        execution3 = "Nirsoft"
+        executionNirsoft = "Nirsoft"
 
         ' The Case labels must equal the ListBox2 items exactly. A text that matches no case
         ' leaves both the description and file1 unchanged.
@@ -501,16 +502,16 @@ Public Class Form1
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        ' execution4 is set only by a ListBox3 selection, so Run does nothing until a password
-        ' tool has been picked.
-        If execution4 = "PasswordTool" Then
+        ' executionPasswordTool is set only by a ListBox3 selection, so Run does nothing until a
+        ' password tool has been picked.
+        If executionPasswordTool = "PasswordTool" Then
             ListBox3_SelectedIndexChanged(ListBox3, e)
             Launcher("\deftwin\Nirsoft\PasswordTools\" & file1)
         End If
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
-        execution4 = "PasswordTool"
+        executionPasswordTool = "PasswordTool"
 
         ' The Case labels must equal the ListBox3 items exactly, and the folder used is the
         ' PasswordTools subfolder of Nirsoft.
