@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form1
     Public ris As DialogResult
-    Public str As String
+    Public logFolder As String
     ''' <summary>
     ''' file1 is declared without a type, so it is an Object. It is shared by the Sysinternals,
     ''' Nirsoft and password lists. Each Run button first stores its own list's choice here again,
@@ -182,13 +182,12 @@ Public Class Form1
         ' Form1_Load runs before the form is first shown, so the folder prompt appears before the
         ' main window. Its result decides whether the whole session is logged.
         ris = FolderBrowserDialog1.ShowDialog()
-        str = FolderBrowserDialog1.SelectedPath
+        logFolder = FolderBrowserDialog1.SelectedPath
 
         ' If the selected path is not an existing folder, AuditLog is set to an empty string. That
         ' value is the session-wide signal that no log file is open.
-        If My.Computer.FileSystem.DirectoryExists(str) Then
-            Dim CurrentDirectory As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(str)
-            AuditLog = CurrentDirectory.FullName & "\" & "auditlog.txt"
+        If My.Computer.FileSystem.DirectoryExists(logFolder) Then
+            AuditLog = My.Computer.FileSystem.GetDirectoryInfo(logFolder).FullName & "\" & "auditlog.txt"
         Else
             MsgBox("No logs will be saved for this session.", vbInformation + vbSystemModal)
             AuditLog = ""
